@@ -562,7 +562,7 @@ Partial Public Class ds_cajero
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub AddticketsRow(ByVal row As ticketsRow)
+        Public Overloads Sub AddticketsRow(ByVal row As ticketsRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -1,0 +1,9 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, and runs the tests against the SQL Server stand-in.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests -nologo -v q
+source scripts/servicios.sh --reset
+export MONO_IOMAP=all
+xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
+  tests/bin/Debug/net48/FilaVirtualOperador.Tests.dll -parallel none "$@"
