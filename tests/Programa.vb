@@ -8,7 +8,7 @@ Imports FilaVirtual_Operador
 ''' Runs the program's forms on one UI thread, as the program does (frmMain is its default instance),
 ''' answers the dialogs they open, and reads the database through the SQL Server stand-in.
 ''' </summary>
-Public Module Programa
+Friend Module Programa
     Private contexto As Control
 
     Private Sub IniciarHilo()
@@ -103,10 +103,27 @@ Public Module Programa
         Return EnUI(Function() If(p IsNot Nothing, p.GetValue(objeto), objeto.GetType().GetField(nombre, todos).GetValue(objeto)))
     End Function
 
+    ''' <summary>Runs a handler of the form on the UI thread, as its event does.</summary>
+    Public Sub Manejar(objeto As Object, nombre As String)
+        Dim metodo = objeto.GetType().GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Instance)
+        EnUI(Sub() metodo.Invoke(objeto, {objeto, EventArgs.Empty}))
+    End Sub
+
     ''' <summary>Clicks a control or menu item of the form on the UI thread.</summary>
     Public Sub Clic(objeto As Object, nombre As String)
         Dim control As Object = Miembro(Of Object)(objeto, nombre)
         EnUI(Sub() control.PerformClick())
+    End Sub
+
+    ''' <summary>Selects an item of a ListView and releases the mouse over it, as a click does.</summary>
+    Public Sub ClicEnLista(lista As ListView, texto As String, Optional boton As MouseButtons = MouseButtons.Left)
+        EnUI(Sub()
+                 Dim item = lista.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = texto)
+                 item.Selected = True
+                 Dim b = item.Bounds
+                 GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).
+                     Invoke(lista, {New MouseEventArgs(boton, 1, b.X + 5, b.Y + b.Height \ 2, 0)})
+             End Sub)
     End Sub
 
     ''' <summary>Runs T-SQL with @p0, @p1… through the stand-in and returns its first result.</summary>
@@ -130,7 +147,7 @@ Public Module Programa
 
     ''' <summary>Issues a waiting ticket, as the kiosk does, emitted some minutes ago; returns its id.</summary>
     Public Function NuevoTicket(nro As String, Optional minutos As Integer = 5, Optional prioridad As Boolean = False,
-                                Optional idpuesto As Integer = 0, Optional servicio As String = "1") As Integer
+                                Optional idpuesto As Integer = 0, Optional servicio As String = "CAJA") As Integer
         Return CInt(Valor("INSERT INTO tickets (nroticket, servicio, prioridad, emitido, estado, idpuesto, idpantalla, numerocliente, textocliente) " &
                           "VALUES (@p0, @p1, @p2, DATEADD(minute, -@p3, GETDATE()), 'EN ESPERA', @p4, 1, @p5, @p6); SELECT SCOPE_IDENTITY()",
                           nro, servicio, prioridad, minutos, idpuesto, "099" & nro, "Cliente " & nro))

@@ -648,7 +648,7 @@ Namespace ds_cajeroTableAdapters
             End If
             Dim returnValue As Integer
             Try 
-                returnValue = command.ExecuteNonQuery
+                returnValue = CInt(command.ExecuteScalar)
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
                     command.Connection.Close
