@@ -23,7 +23,7 @@ Public Class DatosTests
         Dim otro = NuevoTicket("A003")
         Sql("UPDATE tickets SET estado = 'ATENDIENDO', idpersona = 1, atendido = emitido WHERE id IN (@p0, @p1); UPDATE tickets SET estado = 'ATENDIENDO', idpersona = 2, atendido = GETDATE() WHERE id = @p2", ayer, hoy, otro)
         Assert.Equal(hoy, New consultas().traerUltimoTicketSinFinalizar(1))
-        Sql("UPDATE tickets SET estado = 'FINALIZADO' WHERE id = @p0", hoy)
+        Sql("UPDATE tickets SET estado = 'FINALIZADO', finalizado = GETDATE() WHERE id = @p0", hoy)
         Assert.Null(New consultas().traerUltimoTicketSinFinalizar(1))
     End Sub
 

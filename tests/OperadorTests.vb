@@ -18,12 +18,12 @@ Public Class OperadorTests
         Assert.Equal(1, pausa("idpuesto"))
         Assert.True(IsDBNull(pausa("finalizado")))
         Assert.Equal(CInt(pausa("idpausa")), Miembro(Of Integer)(f, "xidpausaoperador"))
-        Assert.True(EnUI(Function() f.desconectadoStatusLabel.Visible AndAlso Not f.conectadoStatuslabel.Visible))
-        Assert.True(EnUI(Function() f.MenuContinuarAtencion.Visible AndAlso Not f.MenupausarAtención.Visible))
+        Assert.True(EnUI(Function() f.desconectadoStatusLabel.Available AndAlso Not f.conectadoStatuslabel.Available))
+        Assert.True(EnUI(Function() f.MenuContinuarAtencion.Available AndAlso Not f.MenupausarAtención.Available))
 
         EnUI(Sub() f.MenuContinuarAtencion.PerformClick())
         Assert.False(IsDBNull(Valor("SELECT finalizado FROM pausasoperador WHERE idusuario = 1")))
-        Assert.True(EnUI(Function() f.conectadoStatuslabel.Visible AndAlso f.MenupausarAtención.Visible))
+        Assert.True(EnUI(Function() f.conectadoStatuslabel.Available AndAlso f.MenupausarAtención.Available))
     End Sub
 
     <Fact>
@@ -35,7 +35,7 @@ Public Class OperadorTests
         EnUI(Sub() lista.btnCancelar.PerformClick())
         Terminar(clic)
         Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM pausasoperador")))
-        Assert.True(EnUI(Function() f.conectadoStatuslabel.Visible))
+        Assert.True(EnUI(Function() f.conectadoStatuslabel.Available))
     End Sub
 
     <Fact>
@@ -43,6 +43,7 @@ Public Class OperadorTests
         Preparar()
         NuevoTicket("A001")
         Dim f = Abrir()
+        EnUI(Sub() f.tabPrincipal.SelectedTab = f.tabConfig)
         Assert.True(EnUI(Function() f.mostrarTelefonoEnListaTickets.Checked))
         EnUI(Sub()
                  f.mostrarTelefonoEnListaTickets.Checked = False
@@ -66,8 +67,7 @@ Public Class OperadorTests
         Assert.Equal("/tmp/grabaciones", Settings.grabarAudioRutaArchivos)
         Dim fila = EnUI(Function() f.listTickets.Items(0).SubItems(2).Text & "|" & f.listTickets.Items(0).SubItems(3).Text)
         Assert.Equal("|Cliente A001", fila)
-        Settings.Reload()
-        Assert.Equal(7, Settings.llamadoAutomaticoTimer)
+        Assert.Equal(7, New Global.FilaVirtual_Operador.My.MySettings().llamadoAutomaticoTimer)
     End Sub
 
     <Fact>
@@ -76,6 +76,7 @@ Public Class OperadorTests
         Dim carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "audios_" & Guid.NewGuid().ToString("N"))
         Settings.grabarAudioRutaArchivos = carpeta
         Dim f = Abrir()
+        EnUI(Sub() f.tabPrincipal.SelectedTab = f.tabConfig)
         Assert.NotEmpty(EnUI(Function() Miembro(Of ComboBox)(f, "cboAudioSource").Items.Cast(Of Object)().ToList()))
         Clic(f, "cmdRecord")
         Threading.Thread.Sleep(1200)

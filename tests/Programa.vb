@@ -10,6 +10,12 @@ Imports FilaVirtual_Operador
 ''' </summary>
 Friend Module Programa
     Private contexto As Control
+    Private ReadOnly cadena As String = ConfigurationManager.ConnectionStrings("FilaVirtual_Operador.My.MySettings.colavirtualConnectionString").ConnectionString
+
+    ''' <summary>Under the test runner Mono reads no applicationSettings: the program gets the same connection string from them.</summary>
+    Sub New()
+        Settings("colavirtualConnectionString") = cadena
+    End Sub
 
     Private Sub IniciarHilo()
         If contexto IsNot Nothing Then Return
@@ -128,7 +134,6 @@ Friend Module Programa
 
     ''' <summary>Runs T-SQL with @p0, @p1… through the stand-in and returns its first result.</summary>
     Public Function Sql(texto As String, ParamArray valores() As Object) As DataTable
-        Dim cadena = ConfigurationManager.ConnectionStrings("FilaVirtual_Operador.My.MySettings.colavirtualConnectionString").ConnectionString
         Using cn As New SqlConnection(cadena), cmd As New SqlCommand(texto, cn)
             For i = 0 To valores.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, If(valores(i), DBNull.Value))
