@@ -13,7 +13,7 @@ registro="$(mktemp)"
 dotnet run --no-build --project "$raiz/stubs/sqlserver" -- "$@" >"$registro" 2>&1 &
 standin=$!
 detener() {
-  kill "$standin" 2>/dev/null; wait "$standin" 2>/dev/null
+  kill "$standin" 2>/dev/null; wait "$standin" 2>/dev/null || true
   [ -n "${pg_iniciado:-}" ] && pg_ctlcluster 15 main stop
   rm -f "$registro"
 }
