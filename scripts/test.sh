@@ -5,5 +5,6 @@ cd "$(dirname "$0")/.."
 dotnet build tests -nologo -v q
 source scripts/servicios.sh --reset
 export MONO_IOMAP=all
-xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
+paquetes="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')"
+xvfb-run -a mono "$paquetes/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
   tests/bin/Debug/net48/FilaVirtualOperador.Tests.dll -parallel none -appdomains required "$@"
