@@ -153,7 +153,6 @@ Partial Public Class frmMain
             dapuestos = New ds_cajeroTableAdapters.puestosTableAdapter
             dapausaoperador = New ds_cajeroTableAdapters.pausasoperadorTableAdapter
             daServicios = New ds_cajeroTableAdapters.listaServiciosDisponiblesTableAdapter
-            daTicketOperaciones = New ds_cajeroTableAdapters.ticketoperacionesTableAdapter
 
             idusuario = My.Settings.idusuario
             cajero = My.Settings.usuario
@@ -325,7 +324,7 @@ Partial Public Class frmMain
             Dim datocliente As String = String.Empty
             If My.Settings.solicitarInfoCliente Then datocliente = InputBox("Código del cliente", "Finalizar ticket " & vNroTicket)
             daConsultas.finalizarTicket(IdPuesto, idusuario, textoOperacionSeleccionada, datocliente, vidTicket)
-            daTicketOperaciones.UpdateHoraFinal(daConsultas.traerFechaHora(), vidTicket)
+            TicketoperacionesTableAdapter.UpdateHoraFinal(daConsultas.traerFechaHora(), vidTicket)
             VolverALista()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error: Al finalizar el ticket")
