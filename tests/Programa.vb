@@ -30,6 +30,18 @@ Friend Module Programa
         hilo.IsBackground = True
         hilo.Start()
         listo.WaitOne()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Detener(hilo)
+    End Sub
+
+    ''' <summary>Before the runner unloads the tests, disposes the forms and ends the UI thread, so that no window is left painting.</summary>
+    Private Sub Detener(hilo As Thread)
+        EnUI(Sub()
+                 For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                     f.Dispose()
+                 Next
+                 Application.ExitThread()
+             End Sub)
+        hilo.Join()
     End Sub
 
     Public Function EnUI(Of T)(f As Func(Of T)) As T
