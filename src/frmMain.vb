@@ -246,7 +246,7 @@ Partial Public Class frmMain
         vidTicket = drticket.id
         vNroTicket = drticket.nroticket
         xidServicio = drticket.servicio
-        vprioridad = If(Not drticket.IsprioridadNull AndAlso drticket.prioridad, 1, 0)
+        vprioridad = If(Prioritario(drticket), 1, 0)
         vidpantalla = If(drticket.IsidpantallaNull, 0, drticket.idpantalla)
         xticketAtendido = drticket.atendido
         lbl_ticket.Text = vNroTicket
@@ -257,6 +257,11 @@ Partial Public Class frmMain
         HabilitarAtencion(True)
         tabPrincipal.SelectedTab = tabTicket
     End Sub
+
+    ' A ticket whose priority is NULL is not a priority one.
+    Private Function Prioritario(ByVal dr As ds_cajero.ticketsRow) As Boolean
+        Return Not dr.IsprioridadNull AndAlso dr.prioridad
+    End Function
 
     Private Sub HabilitarAtencion(ByVal atendiendo As Boolean)
         btn_llamar.Enabled = Not atendiendo
@@ -290,7 +295,7 @@ Partial Public Class frmMain
             datickets.FillByEnEspera(dttickets, IdPuesto)
             drticket = Nothing
             For Each dr As ds_cajero.ticketsRow In dttickets
-                If drticket Is Nothing OrElse (AtenderPrioridad AndAlso Not drticket.prioridad AndAlso Not dr.IsprioridadNull AndAlso dr.prioridad) Then drticket = dr
+                If drticket Is Nothing OrElse (AtenderPrioridad AndAlso Not Prioritario(drticket) AndAlso Prioritario(dr)) Then drticket = dr
             Next
             If drticket Is Nothing Then
                 MessageBox.Show("No hay tickets en espera", "Llamar ticket")

@@ -32,7 +32,8 @@ Public Class AtencionTests
     Public Sub Llamar_en_un_puesto_que_atiende_prioridad_toma_primero_la_prioritaria()
         Preparar()
         Sql("UPDATE puestos SET atender_prioridad = 1 WHERE id = 1")
-        NuevoTicket("A001", minutos:=9)
+        ' A ticket whose priority the kiosk left NULL counts as not priority.
+        Sql("UPDATE tickets SET prioridad = NULL WHERE id = @p0", NuevoTicket("A001", minutos:=9))
         Dim id = NuevoTicket("P001", minutos:=2, prioridad:=True)
         Dim f = Abrir()
         EnUI(Sub() f.btn_llamar.PerformClick())
