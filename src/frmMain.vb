@@ -157,7 +157,7 @@ Partial Public Class frmMain
             idusuario = My.Settings.idusuario
             cajero = My.Settings.usuario
             IdPuesto = My.Settings.idpuesto
-            ' Sin puesto válido se pide uno; frmListaPuestos lo escribe en IdPuesto/PuestoNombre.
+            ' Without a valid counter one is asked for; frmListaPuestos writes it into IdPuesto/PuestoNombre.
             If IdPuesto = 0 OrElse dapuestos.verificarPuesto(IdPuesto) = 0 Then
                 IdPuesto = 0
                 frmListaPuestos.ShowDialog()
@@ -184,7 +184,7 @@ Partial Public Class frmMain
             If cboAudioSource.Items.Count > My.Settings.grabarDeviceIndex Then cboAudioSource.SelectedIndex = My.Settings.grabarDeviceIndex
             CargarConfiguracion()
 
-            ' Un ticket que el operador dejó en atención hoy se retoma.
+            ' A ticket that the operator left in attention today is taken up again.
             Dim idPendiente As Integer? = daConsultas.traerUltimoTicketSinFinalizar(idusuario)
             If idPendiente.HasValue Then
                 MostrarTicket(idPendiente.Value)
@@ -495,7 +495,12 @@ Partial Public Class frmMain
 
     Private Sub cmdPlayWithDefaultPlayer_Click(sender As Object, e As EventArgs) Handles cmdPlayWithDefaultPlayer.Click
         Try
-            Process.Start(xArchivoAudio)
+            ' Mono's shell execute never hands a document to the desktop's opener: on Unix xdg-open is asked directly.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                Process.Start("xdg-open", """" & xArchivoAudio & """")
+            Else
+                Process.Start(xArchivoAudio)
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error: Al reproducir")
         End Try

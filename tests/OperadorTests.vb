@@ -89,5 +89,17 @@ Public Class OperadorTests
         Assert.Equal("00:00:01", Miembro(Of Label)(f, "lblTime").Text)
         Assert.Equal((bytes.Length \ 1024) & " KB", Miembro(Of Label)(f, "lblSize").Text)
         Assert.True(Miembro(Of Button)(f, "cmdPlayWithDefaultPlayer").Enabled)
+
+        ' Reproducir hands the WAV to the desktop's opener: an xdg-open first on PATH writes down what it was asked to open.
+        Dim abridor = IO.Path.Combine(carpeta, "xdg-open")
+        IO.File.WriteAllText(abridor, "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > ""$0.abierto""" & vbLf)
+        Process.Start("chmod", "+x " & abridor).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", carpeta & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Clic(f, "cmdPlayWithDefaultPlayer")
+        For i = 1 To 100
+            If IO.File.Exists(abridor & ".abierto") AndAlso IO.File.ReadAllText(abridor & ".abierto") <> "" Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Assert.Equal(archivo, IO.File.ReadAllText(abridor & ".abierto"))
     End Sub
 End Class
