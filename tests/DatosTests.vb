@@ -35,6 +35,11 @@ Public Class DatosTests
         Dim pausas = New pausasoperadorTableAdapter().GetData()
         Assert.Equal(Date.Today, pausas.Single().iniciado.Date)
         Assert.True(pausas.Single().IsfinalizadoNull())
+        Dim adaptador = New pausasoperadorTableAdapter()
+        adaptador.IniciarPausa("1", 2, 2, "operador2", "BAÑO")
+        adaptador.FinalizarPausa(1)
+        Assert.Equal(1, New consultas().traerPausaOperadorPendienteHoy(2))
+        Assert.Equal(0, New consultas().traerPausaOperadorPendienteHoy(1))
     End Sub
 
     <Fact>

@@ -148,9 +148,10 @@ Namespace ds_cajeroTableAdapters
             CType(Me._commandCollection(16),System.Data.SqlClient.SqlCommand).Parameters.Add(New System.Data.SqlClient.SqlParameter("@id", System.Data.SqlDbType.Int, 4, System.Data.ParameterDirection.Input, 10, 0, Nothing, System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(17) = New System.Data.SqlClient.SqlCommand()
             CType(Me._commandCollection(17),System.Data.SqlClient.SqlCommand).Connection = New System.Data.SqlClient.SqlConnection(My.MySettings.Default.colavirtualConnectionString)
-            CType(Me._commandCollection(17),System.Data.SqlClient.SqlCommand).CommandText = "select count(*) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"from pausasoperador "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"where idusuario = 1 "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"and cast("& _ 
+            CType(Me._commandCollection(17),System.Data.SqlClient.SqlCommand).CommandText = "select count(*) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"from pausasoperador "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"where idusuario = @idusuario "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"and cast("& _ 
                 "iniciado as date)=cast(getdate() as date)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"and finalizado is null"
             CType(Me._commandCollection(17),System.Data.SqlClient.SqlCommand).CommandType = System.Data.CommandType.Text
+            CType(Me._commandCollection(17),System.Data.SqlClient.SqlCommand).Parameters.Add(New System.Data.SqlClient.SqlParameter("@idusuario", System.Data.SqlDbType.Int, 4, System.Data.ParameterDirection.Input, 0, 0, "idusuario", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(18) = New System.Data.SqlClient.SqlCommand()
             CType(Me._commandCollection(18),System.Data.SqlClient.SqlCommand).Connection = New System.Data.SqlClient.SqlConnection(My.MySettings.Default.colavirtualConnectionString)
             CType(Me._commandCollection(18),System.Data.SqlClient.SqlCommand).CommandText = "SELECT       GETDATE() AS fechahora"
@@ -745,8 +746,9 @@ Namespace ds_cajeroTableAdapters
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
          System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function traerPausaOperadorPendienteHoy() As System.Nullable(Of Integer)
+        Public Overloads Overridable Function traerPausaOperadorPendienteHoy(ByVal idusuario As Integer) As System.Nullable(Of Integer)
             Dim command As System.Data.SqlClient.SqlCommand = CType(Me.CommandCollection(17),System.Data.SqlClient.SqlCommand)
+            command.Parameters(0).Value = CType(idusuario,Integer)
             Dim previousConnectionState As System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And System.Data.ConnectionState.Open)  _
                         <> System.Data.ConnectionState.Open) Then
