@@ -1,6 +1,6 @@
 Imports FilaVirtual_Operador
 
-''' <summary>Call next (job 3), call this ticket (4), call again (5), finish (6) and discard (7).</summary>
+''' <summary>Call next, call this ticket, call again, finish and discard.</summary>
 Public Class AtencionTests
 
     Private Shared Function Estado(id As Integer) As DataRow

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports FilaVirtual_Operador
 Imports FilaVirtual_Operador.ds_cajeroTableAdapters
 
-''' <summary>The program's TableAdapters against the SQL Server stand-in, as the jobs call them.</summary>
+''' <summary>The program's TableAdapters against the SQL Server stand-in, as the program calls them.</summary>
 Public Class DatosTests
 
     <Fact>

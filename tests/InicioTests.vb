@@ -1,6 +1,6 @@
 Imports FilaVirtual_Operador
 
-''' <summary>The start (job 1), the waiting list (job 2), the tray icon (job 14) and the version (job 15).</summary>
+''' <summary>The start, the waiting list, the tray icon and the version.</summary>
 Public Class InicioTests
 
     <Fact>

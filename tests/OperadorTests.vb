@@ -1,6 +1,6 @@
 Imports FilaVirtual_Operador
 
-''' <summary>Pause and continue (job 11), the configuration tab (job 12) and the audio test (job 13).</summary>
+''' <summary>Pause and continue, the configuration tab and the audio test.</summary>
 Public Class OperadorTests
 
     <Fact>

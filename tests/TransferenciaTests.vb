@@ -1,6 +1,6 @@
 Imports FilaVirtual_Operador
 
-''' <summary>Transfer to a service (job 8), to a counter (job 9), and operations on the ticket (job 10).</summary>
+''' <summary>Transfer to a service, to a counter, and operations on the ticket.</summary>
 Public Class TransferenciaTests
 
     Private Shared Function Ticket(id As Integer) As DataRow
