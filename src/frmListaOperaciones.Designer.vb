@@ -22,7 +22,7 @@ Partial Class frmListaOperaciones
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.listParametros = New System.Windows.Forms.ListView()
+        Me.listOperaciones = New System.Windows.Forms.ListView()
         Me.descripcion = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.valor = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.btnAceptar = New System.Windows.Forms.Button()
@@ -30,21 +30,21 @@ Partial Class frmListaOperaciones
         Me.btnCancelar = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'listParametros
+        'listOperaciones
         '
-        Me.listParametros.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.listOperaciones.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.listParametros.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.descripcion, Me.valor})
-        Me.listParametros.Font = New System.Drawing.Font("Century Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.listParametros.GridLines = True
-        Me.listParametros.HideSelection = False
-        Me.listParametros.Location = New System.Drawing.Point(2, 23)
-        Me.listParametros.Name = "listParametros"
-        Me.listParametros.Size = New System.Drawing.Size(299, 295)
-        Me.listParametros.TabIndex = 0
-        Me.listParametros.UseCompatibleStateImageBehavior = False
-        Me.listParametros.View = System.Windows.Forms.View.List
+        Me.listOperaciones.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.descripcion, Me.valor})
+        Me.listOperaciones.Font = New System.Drawing.Font("Century Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.listOperaciones.GridLines = True
+        Me.listOperaciones.HideSelection = False
+        Me.listOperaciones.Location = New System.Drawing.Point(2, 23)
+        Me.listOperaciones.Name = "listOperaciones"
+        Me.listOperaciones.Size = New System.Drawing.Size(299, 295)
+        Me.listOperaciones.TabIndex = 0
+        Me.listOperaciones.UseCompatibleStateImageBehavior = False
+        Me.listOperaciones.View = System.Windows.Forms.View.List
         '
         'descripcion
         '
@@ -97,7 +97,7 @@ Partial Class frmListaOperaciones
         Me.Controls.Add(Me.btnCancelar)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.btnAceptar)
-        Me.Controls.Add(Me.listParametros)
+        Me.Controls.Add(Me.listOperaciones)
         Me.Name = "frmListaOperaciones"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
@@ -107,7 +107,7 @@ Partial Class frmListaOperaciones
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents listParametros As System.Windows.Forms.ListView
+    Friend WithEvents listOperaciones As System.Windows.Forms.ListView
     Friend WithEvents btnAceptar As System.Windows.Forms.Button
     Friend WithEvents descripcion As System.Windows.Forms.ColumnHeader
     Friend WithEvents valor As System.Windows.Forms.ColumnHeader

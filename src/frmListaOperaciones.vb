@@ -37,8 +37,8 @@ Public Class frmListaOperaciones
             lstlistaop.Add(listViewItem1)
         Next
 
-        listParametros.Items.Clear()
-        listParametros.Items.AddRange(lstlistaop.ToArray)
+        listOperaciones.Items.Clear()
+        listOperaciones.Items.AddRange(lstlistaop.ToArray)
 
 
     End Sub
@@ -62,12 +62,12 @@ Public Class frmListaOperaciones
         Me.Close()
     End Sub
 
-    Private Sub listParametros_MouseUp(sender As Object, e As MouseEventArgs) Handles listParametros.MouseUp
+    Private Sub listOperaciones_MouseUp(sender As Object, e As MouseEventArgs) Handles listOperaciones.MouseUp
 
         Try
             Dim itm As ListViewItem
-            If listParametros.SelectedItems.Count > 0 Then
-                itm = listParametros.GetItemAt(e.X, e.Y)
+            If listOperaciones.SelectedItems.Count > 0 Then
+                itm = listOperaciones.GetItemAt(e.X, e.Y)
                 xvalorseleccionado = CInt(itm.SubItems(1).Text)
                 xtextoseleccionado = itm.SubItems(0).Text
             End If

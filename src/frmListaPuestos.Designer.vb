@@ -22,7 +22,7 @@ Partial Class frmListaPuestos
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.listParametros = New System.Windows.Forms.ListView()
+        Me.listPuestos = New System.Windows.Forms.ListView()
         Me.descripcion = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.valor = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.btnAceptar = New System.Windows.Forms.Button()
@@ -30,21 +30,21 @@ Partial Class frmListaPuestos
         Me.btnCancelar = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'listParametros
+        'listPuestos
         '
-        Me.listParametros.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.listPuestos.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.listParametros.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.descripcion, Me.valor})
-        Me.listParametros.Font = New System.Drawing.Font("Century Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.listParametros.GridLines = True
-        Me.listParametros.HideSelection = False
-        Me.listParametros.Location = New System.Drawing.Point(2, 23)
-        Me.listParametros.Name = "listParametros"
-        Me.listParametros.Size = New System.Drawing.Size(299, 295)
-        Me.listParametros.TabIndex = 0
-        Me.listParametros.UseCompatibleStateImageBehavior = False
-        Me.listParametros.View = System.Windows.Forms.View.List
+        Me.listPuestos.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.descripcion, Me.valor})
+        Me.listPuestos.Font = New System.Drawing.Font("Century Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.listPuestos.GridLines = True
+        Me.listPuestos.HideSelection = False
+        Me.listPuestos.Location = New System.Drawing.Point(2, 23)
+        Me.listPuestos.Name = "listPuestos"
+        Me.listPuestos.Size = New System.Drawing.Size(299, 295)
+        Me.listPuestos.TabIndex = 0
+        Me.listPuestos.UseCompatibleStateImageBehavior = False
+        Me.listPuestos.View = System.Windows.Forms.View.List
         '
         'descripcion
         '
@@ -96,7 +96,7 @@ Partial Class frmListaPuestos
         Me.Controls.Add(Me.btnCancelar)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.btnAceptar)
-        Me.Controls.Add(Me.listParametros)
+        Me.Controls.Add(Me.listPuestos)
         Me.Name = "frmListaPuestos"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
@@ -107,7 +107,7 @@ Partial Class frmListaPuestos
 
     End Sub
 
-    Friend WithEvents listParametros As ListView
+    Friend WithEvents listPuestos As ListView
     Friend WithEvents btnAceptar As Button
     Friend WithEvents descripcion As ColumnHeader
     Friend WithEvents valor As ColumnHeader

@@ -9,7 +9,7 @@ Public Class frmListaPuestos
     Dim daPuestos As New ds_cajeroTableAdapters.puestosTableAdapter
     Public xvalorseleccionado As Integer = 0
     Public xtextoseleccionado As String = String.Empty
-    Private Sub frmListaOperaciones_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmListaPuestos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Reset on each load so a reused instance does not carry a previous choice.
         xvalorseleccionado = 0
         daPuestos.FillByHabilitados(dsOperador.puestos)
@@ -23,8 +23,8 @@ Public Class frmListaPuestos
             _Item.SubItems.Add(dr.id)
             lstItems.Add(_Item)
         Next
-        listParametros.Items.Clear()
-        listParametros.Items.AddRange(lstItems.ToArray)
+        listPuestos.Items.Clear()
+        listPuestos.Items.AddRange(lstItems.ToArray)
     End Sub
 
     Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click
@@ -43,12 +43,12 @@ Public Class frmListaPuestos
         Me.Close()
     End Sub
 
-    Private Sub listParametros_MouseUp(sender As Object, e As MouseEventArgs) Handles listParametros.MouseUp
+    Private Sub listPuestos_MouseUp(sender As Object, e As MouseEventArgs) Handles listPuestos.MouseUp
         Try
-            If listParametros.SelectedItems.Count > 0 Then
+            If listPuestos.SelectedItems.Count > 0 Then
                 ' Only mouse releases update the choice. Releasing off any item gives Nothing
                 ' here, and the Catch reports it.
-                Dim itemSeleccionado As ListViewItem = listParametros.GetItemAt(e.X, e.Y)
+                Dim itemSeleccionado As ListViewItem = listPuestos.GetItemAt(e.X, e.Y)
                 xvalorseleccionado = itemSeleccionado.SubItems.Item(1).Text
                 xtextoseleccionado = itemSeleccionado.Text
             End If

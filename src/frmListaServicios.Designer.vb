@@ -23,7 +23,7 @@ Partial Class frmListaServicios
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.listPuestos = New System.Windows.Forms.ListView()
+        Me.listServicios = New System.Windows.Forms.ListView()
         Me.descripcion = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.valor = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.btnAceptar = New System.Windows.Forms.Button()
@@ -32,21 +32,21 @@ Partial Class frmListaServicios
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.SuspendLayout()
         '
-        'listPuestos
+        'listServicios
         '
-        Me.listPuestos.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.listServicios.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.listPuestos.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.descripcion, Me.valor})
-        Me.listPuestos.Font = New System.Drawing.Font("Century Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.listPuestos.GridLines = True
-        Me.listPuestos.HideSelection = False
-        Me.listPuestos.Location = New System.Drawing.Point(3, 21)
-        Me.listPuestos.Name = "listPuestos"
-        Me.listPuestos.Size = New System.Drawing.Size(292, 303)
-        Me.listPuestos.TabIndex = 0
-        Me.listPuestos.UseCompatibleStateImageBehavior = False
-        Me.listPuestos.View = System.Windows.Forms.View.List
+        Me.listServicios.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.descripcion, Me.valor})
+        Me.listServicios.Font = New System.Drawing.Font("Century Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.listServicios.GridLines = True
+        Me.listServicios.HideSelection = False
+        Me.listServicios.Location = New System.Drawing.Point(3, 21)
+        Me.listServicios.Name = "listServicios"
+        Me.listServicios.Size = New System.Drawing.Size(292, 303)
+        Me.listServicios.TabIndex = 0
+        Me.listServicios.UseCompatibleStateImageBehavior = False
+        Me.listServicios.View = System.Windows.Forms.View.List
         '
         'descripcion
         '
@@ -99,7 +99,7 @@ Partial Class frmListaServicios
         Me.Controls.Add(Me.btnCancelar)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.btnAceptar)
-        Me.Controls.Add(Me.listPuestos)
+        Me.Controls.Add(Me.listServicios)
         Me.Name = "frmListaServicios"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
@@ -110,7 +110,7 @@ Partial Class frmListaServicios
 
     End Sub
 
-    Friend WithEvents listPuestos As ListView
+    Friend WithEvents listServicios As ListView
     Friend WithEvents btnAceptar As Button
     Friend WithEvents descripcion As ColumnHeader
     Friend WithEvents valor As ColumnHeader

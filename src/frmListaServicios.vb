@@ -12,7 +12,7 @@ Public Class frmListaServicios
     ''' An empty string means nothing chosen. The id stays as the subitem text.
     ''' </summary>
     Public xvalorseleccionado As String = String.Empty
-    Private Sub frmListaOperaciones_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmListaServicios_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         xvalorseleccionado = String.Empty
         daServicios.Fill(dsOperador.listaServiciosDisponibles)
         Dim lstItems As New List(Of ListViewItem)
@@ -25,11 +25,11 @@ Public Class frmListaServicios
             _Item.SubItems.Add(dr.id)
             lstItems.Add(_Item)
         Next
-        listPuestos.Items.Clear()
-        listPuestos.Items.AddRange(lstItems.ToArray)
+        listServicios.Items.Clear()
+        listServicios.Items.AddRange(lstItems.ToArray)
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click
+    Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click
         ' Results reach the caller only through frmMain, since btnAceptar sets no DialogResult.
         If xvalorseleccionado <> String.Empty Then
             frmMain.idServicioSeleccionado = xvalorseleccionado
@@ -45,12 +45,12 @@ Public Class frmListaServicios
         Me.Close()
     End Sub
 
-    Private Sub listParametros_MouseUp(sender As Object, e As MouseEventArgs) Handles listPuestos.MouseUp
+    Private Sub listServicios_MouseUp(sender As Object, e As MouseEventArgs) Handles listServicios.MouseUp
         Try
-            If listPuestos.SelectedItems.Count > 0 Then
+            If listServicios.SelectedItems.Count > 0 Then
                 ' Only mouse releases update the choice. Releasing off any item gives Nothing
                 ' here, and the Catch reports it.
-                Dim itemSeleccionado As ListViewItem = listPuestos.GetItemAt(e.X, e.Y)
+                Dim itemSeleccionado As ListViewItem = listServicios.GetItemAt(e.X, e.Y)
                 xvalorseleccionado = itemSeleccionado.SubItems.Item(1).Text
             End If
         Catch ex As Exception

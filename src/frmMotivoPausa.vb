@@ -35,7 +35,7 @@ Public Class frmMotivoPausa
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click
+    Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click
         ' Stays open until a reason has been picked.
         If xmotivopausa <> String.Empty Then Me.Close()
     End Sub

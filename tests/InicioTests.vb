@@ -16,7 +16,7 @@ Public Class InicioTests
         Assert.Contains("Elija un valor", CerrarMensaje())
         Terminar(clic)
         Dim nombre = CStr(Valor("SELECT nombre FROM puestos WHERE id = 2"))
-        ClicEnLista(lista.listParametros, nombre)
+        ClicEnLista(lista.listPuestos, nombre)
         EnUI(Sub() lista.btnAceptar.PerformClick())
         Terminar(inicio)
 
@@ -50,7 +50,7 @@ Public Class InicioTests
         Settings.idpuesto = 999
         Dim inicio = Comenzar(Sub() Principal.Show())
         Dim lista = Esperar(Of frmListaPuestos)()
-        ClicEnLista(lista.listParametros, CStr(Valor("SELECT nombre FROM puestos WHERE id = 1")))
+        ClicEnLista(lista.listPuestos, CStr(Valor("SELECT nombre FROM puestos WHERE id = 1")))
         EnUI(Sub() lista.btnAceptar.PerformClick())
         Terminar(inicio)
         Assert.Equal(1, Settings.idpuesto)

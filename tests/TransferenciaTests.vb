@@ -15,7 +15,7 @@ Public Class TransferenciaTests
         EnUI(Sub() f.btn_llamar.PerformClick())
         Dim clic = Comenzar(Sub() f.menuOpcionServicio.PerformClick())
         Dim lista = Esperar(Of frmListaServicios)()
-        ClicEnLista(lista.listPuestos, CStr(Valor("SELECT descripcion FROM servicios WHERE id = 'PLAT'")))
+        ClicEnLista(lista.listServicios, CStr(Valor("SELECT descripcion FROM servicios WHERE id = 'PLAT'")))
         EnUI(Sub() lista.btnAceptar.PerformClick())
         Terminar(clic)
         Dim t = Ticket(id)
@@ -75,7 +75,7 @@ Public Class TransferenciaTests
         For Each nombre In nombres
             Dim clic = Comenzar(Sub() f.btnOperacion.PerformClick())
             Dim lista = Esperar(Of frmListaOperaciones)()
-            ClicEnLista(lista.listParametros, nombre)
+            ClicEnLista(lista.listOperaciones, nombre)
             EnUI(Sub() lista.btnAceptar.PerformClick())
             Terminar(clic)
         Next
