@@ -25,11 +25,10 @@ Public Class frmListaOperaciones
             listViewItem1.Text = item.operacion
 
             listViewItem1.UseItemStyleForSubItems = False
-            Dim partes = listViewItem1.SubItems
 
             ' Order matters: SubItems(0) is the item text itself, so the id lands at index 1,
             ' which the mouse handler reads back.
-            With partes
+            With listViewItem1.SubItems
                 .Add(CStr(item.id))
                 .Add(item.operacion)
             End With
@@ -44,15 +43,13 @@ Public Class frmListaOperaciones
     End Sub
 
     Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click
-        Dim elmens As String
         ' A positive id is the only sign that a row was picked.
         If xvalorseleccionado > 0 Then
-            frmMain.IdOperacionSeleccinado = CShort(xvalorseleccionado)
+            frmMain.IdOperacionSeleccionado = CShort(xvalorseleccionado)
             frmMain.textoOperacionSeleccionada = xtextoseleccionado
             Me.Close()
         Else
-            elmens = "Elija un valor de la lista para continuar"
-            MessageBox.Show(elmens, "", MessageBoxButtons.OK)
+            MessageBox.Show("Elija un valor de la lista para continuar", "", MessageBoxButtons.OK)
         End If
     End Sub
 

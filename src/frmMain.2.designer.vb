@@ -55,7 +55,7 @@ Partial Class frmMain
     Friend WithEvents linkFrmPuestos As LinkLabel
     Friend WithEvents LinkMostrarLogs As LinkLabel
     Friend WithEvents HorainicioDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
-    Friend WithEvents peracion As DataGridViewTextBoxColumn
+    Friend WithEvents TextoOperacionDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents SfDataGrid1 As Syncfusion.WinForms.DataGrid.SfDataGrid
     Friend WithEvents PuestosOperadoresConectadosBindingSource As System.Windows.Forms.BindingSource
 End Class

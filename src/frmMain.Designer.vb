@@ -51,7 +51,7 @@ Partial Class frmMain
         Me.btn_finalizar = New System.Windows.Forms.Button()
         Me.gridOperaciones = New System.Windows.Forms.DataGridView()
         Me.HorainicioDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.peracion = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TextoOperacionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TicketoperacionesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Ds_cajero = New FilaVirtual_Operador.ds_cajero()
         Me.tabConfig = New System.Windows.Forms.TabPage()
@@ -388,7 +388,7 @@ Partial Class frmMain
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.gridOperaciones.AutoGenerateColumns = False
-        Me.gridOperaciones.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HorainicioDataGridViewTextBoxColumn, Me.peracion})
+        Me.gridOperaciones.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HorainicioDataGridViewTextBoxColumn, Me.TextoOperacionDataGridViewTextBoxColumn})
         Me.gridOperaciones.DataSource = Me.TicketoperacionesBindingSource
         Me.gridOperaciones.Location = New System.Drawing.Point(8, 166)
         Me.gridOperaciones.Name = "gridOperaciones"
@@ -404,13 +404,13 @@ Partial Class frmMain
         Me.HorainicioDataGridViewTextBoxColumn.Name = "HorainicioDataGridViewTextBoxColumn"
         Me.HorainicioDataGridViewTextBoxColumn.ReadOnly = True
         '
-        'peracion
+        'TextoOperacionDataGridViewTextBoxColumn
         '
-        Me.peracion.DataPropertyName = "textoOperacion"
-        Me.peracion.HeaderText = "Operación"
-        Me.peracion.Name = "peracion"
-        Me.peracion.ReadOnly = True
-        Me.peracion.Width = 280
+        Me.TextoOperacionDataGridViewTextBoxColumn.DataPropertyName = "textoOperacion"
+        Me.TextoOperacionDataGridViewTextBoxColumn.HeaderText = "Operación"
+        Me.TextoOperacionDataGridViewTextBoxColumn.Name = "TextoOperacionDataGridViewTextBoxColumn"
+        Me.TextoOperacionDataGridViewTextBoxColumn.ReadOnly = True
+        Me.TextoOperacionDataGridViewTextBoxColumn.Width = 280
         '
         'TicketoperacionesBindingSource
         '

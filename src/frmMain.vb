@@ -117,7 +117,7 @@ Partial Public Class frmMain
     ''' a larger Integer here (for example from IdPuesto) throws OverflowException rather than
     ''' wrapping.
     ''' </summary>
-    Public IdOperacionSeleccinado As Short
+    Public IdOperacionSeleccionado As Short
     Public textoOperacionSeleccionada As String
     ''' <summary>
     ''' The same Short range applies here, while IdPuesto below is Integer. A station id of 40000
@@ -395,10 +395,10 @@ Partial Public Class frmMain
 
     Private Sub btnOperacion_Click(sender As Object, e As EventArgs) Handles btnOperacion.Click
         Try
-            IdOperacionSeleccinado = 0
+            IdOperacionSeleccionado = 0
             frmListaOperaciones.ShowDialog()
-            If IdOperacionSeleccinado = 0 Then Return
-            TicketoperacionesTableAdapter.InsertNuevo(vidTicket, idusuario, xidServicio, IdOperacionSeleccinado, textoOperacionSeleccionada, daConsultas.traerFechaHora())
+            If IdOperacionSeleccionado = 0 Then Return
+            TicketoperacionesTableAdapter.InsertNuevo(vidTicket, idusuario, xidServicio, IdOperacionSeleccionado, textoOperacionSeleccionada, daConsultas.traerFechaHora())
             TicketoperacionesTableAdapter.FillByIdTicket(Ds_cajero.ticketoperaciones, vidTicket)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error: Al registrar la operación")

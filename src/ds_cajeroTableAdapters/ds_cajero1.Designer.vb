@@ -529,7 +529,7 @@ Namespace ds_cajeroTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDatalSinMiPuesto(ByVal idpuesto As Integer) As ds_cajero.puestosOperadoresConectadosDataTable
+        Public Overloads Overridable Function GetDataSinMiPuesto(ByVal idpuesto As Integer) As ds_cajero.puestosOperadoresConectadosDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(idpuesto,Integer)
             Dim dataTable As ds_cajero.puestosOperadoresConectadosDataTable = New ds_cajero.puestosOperadoresConectadosDataTable()
