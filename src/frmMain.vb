@@ -43,11 +43,6 @@ Partial Public Class frmMain
     Friend WithEvents Label15 As Label
     Friend WithEvents ActualizarconfigToolStripMenuItem As ToolStripMenuItem
 
-    ''' <summary>
-    ''' Class-level Dim is Private. Until assigned, these hold their type defaults: Date.MinValue
-    ''' for Date, 0 for Integer and Short, False for Boolean, and Nothing for String and object
-    ''' references.
-    ''' </summary>
     Dim v_hora As Date
     Dim daConsultas As ds_cajeroTableAdapters.consultas
     Dim daConfiguracion As ds_cajeroTableAdapters.configuracionTableAdapter
@@ -74,9 +69,6 @@ Partial Public Class frmMain
     Dim daAudios As ds_cajeroTableAdapters.ticketaudiosTableAdapter
     Dim daTicketOperaciones As ds_cajeroTableAdapters.ticketoperacionesTableAdapter
 
-    ''' <summary>
-    ''' This starts as False and stays False unless some code sets it.
-    ''' </summary>
     Dim m_CloseOk As Boolean
     Dim cajero As String
     Dim AtenderPrioridad As Boolean
@@ -86,17 +78,9 @@ Partial Public Class frmMain
     Dim vTextoTicket As String
     Dim vidpantalla As Integer
     Dim vprioridad As Integer
-    ''' <summary>
-    ''' This is a String, so it compares as text. "10" and "010" are unequal, and "10" sorts before
-    ''' "9".
-    ''' </summary>
     Dim xidServicio As String
     Dim xusuarioconectado As Boolean
     Dim xContadorTicketsEnLimite As Integer
-    ''' <summary>
-    ''' Until assigned, this is TimeSpan.Zero and xticketAtendido is Date.MinValue. A duration taken
-    ''' as Now minus an unassigned xticketAtendido therefore spans roughly two thousand years.
-    ''' </summary>
     Dim xtiempoticket As TimeSpan
     Dim xticketAtendido As Date
     Dim xArchivoAudio As String
@@ -107,40 +91,16 @@ Partial Public Class frmMain
     Dim xNroTicketSeleccionado As String
 
 
-    ''' <summary>
-    ''' These Public fields can be written by any other form. Nothing is raised when they change, so
-    ''' a form that reads them sees only the values current at that moment.
-    ''' </summary>
     Public idusuario As Integer
-    ''' <summary>
-    ''' Short holds only -32768 to 32767. With overflow checks on, which is the VB default, copying
-    ''' a larger Integer here (for example from IdPuesto) throws OverflowException rather than
-    ''' wrapping.
-    ''' </summary>
     Public IdOperacionSeleccionado As Short
     Public textoOperacionSeleccionada As String
-    ''' <summary>
-    ''' The same Short range applies here, while IdPuesto below is Integer. A station id of 40000
-    ''' fits in IdPuesto but fails when copied into this field.
-    ''' </summary>
     Public idPuestoSeleccionado As Short
     Public idOperadorSeleccionado As Short
-    ''' <summary>
-    ''' Also a String, so it is matched as text against xidServicio in the same way.
-    ''' </summary>
     Public idServicioSeleccionado As String
-    ''' <summary>
-    ''' In VB, DateTime and Date are the same type, so xhorainicio and v_hora can be compared or
-    ''' subtracted directly.
-    ''' </summary>
     Dim xhorainicio As DateTime
     Public IdPuesto As Integer
     Public PuestoNombre As String
 
-    ''' <summary>
-    ''' This WithEvents field follows the same rule: its recorder event handlers attach only to the
-    ''' instance currently assigned.
-    ''' </summary>
     Friend WithEvents AudioRecorder1 As CSAudioRecorder.AudioRecorder
 
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
